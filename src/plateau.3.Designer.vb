@@ -1,0 +1,4 @@
+Partial Class plateau
+    Inherits System.Windows.Forms.Form
+
+End Class
