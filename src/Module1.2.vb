@@ -5,7 +5,7 @@ Option Explicit On
 ''' per-player variables and controls to use, so the four copies of every field must be kept in
 ''' step.
 ''' </summary>
-Module Module1
+Partial Module Module1
 
     'assets
     Public tour As Integer    ' Current player
@@ -19,28 +19,6 @@ Module Module1
     ''' </summary>
     Public dicenumber As Integer ' dice'
     Public stockjaune, stockvert, stockbleu, stockrouge As Integer
-    ''' <summary>
-    ''' Each positionjN list holds one picture box per square, indexed 0 to 11 by casejN. Only the
-    ''' box at the current square is visible.
-    ''' </summary>
-    Public positionj1, positionj2, positionj3, positionj4 As ArrayList
-    ''' <summary>
-    ''' assetsjN holds four counts by index: 0 jaune, 1 vert, 2 bleu, 3 rouge. The elements are
-    ''' Objects, so the "+ 1" in acheter relies on Option Strict Off late binding.
-    ''' </summary>
-    Public assetsj1, assetsj2, assetsj3, assetsj4 As ArrayList
-    Public valuejaune, valuerouge, valuevert, valuebleu As Single
-    ''' <summary>
-    ''' Square index from 0 to 11, used directly as an index into positionjN.
-    ''' </summary>
-    Public casej1, casej2, casej3, casej4 As Integer
-    ''' <summary>
-    ''' When endturn is True the move is finished, and the next click on the dice passes the turn
-    ''' instead of rolling.
-    ''' </summary>
-    Public endturn As Boolean
-    Public moneyj1, moneyj2, moneyj3, moneyj4 As Integer
-    Public newturn, endbuysell As Boolean
   
     ' tour
     'avoir active uniquement le joueur a qui est son tour

@@ -1,4 +1,4 @@
-Module Module1
+Partial Module Module1
     ''' <summary>
     ''' Applies the effect of the square a player lands on. The argument is the square index counted
     ''' from zero, 0 to 11. Any other value matches no Case and changes nothing, not even

@@ -1,15 +1,4 @@
-Module Module1
-
-    Public assetsj1 As ArrayList
-    Public assetsj2 As ArrayList
-    Public assetsj3 As ArrayList
-    Public assetsj4 As ArrayList
-    Public valuejaune As Single
-    Public valuerouge As Single
-    Public valuevert As Single
-    Public valuebleu As Single
-    Public moneyj1, moneyj2, moneyj3, moneyj4 As Integer
-    Public capitaltotalj1, capitaltotalj2, capitaltotalj3, capitaltotalj4 As Integer
+Partial Module Module1
 
     ''' <summary>
     ''' Totals are rounded to Integer, halves to even: cash 10 plus holdings worth 2.5 gives 12.

@@ -212,4 +212,18 @@ Partial Module Module1
             End Select
         End With
     End Sub
+    ''' <summary>
+    ''' Called by each tick of findujeu once the game length has run out. The timer is stopped, the
+    ''' players are ranked one last time and the ranking lines in use are announced; then the board
+    ''' closes, and the program ends with its last form.
+    ''' </summary>
+    Public Sub endofthegame()
+        plateau.findujeu.Enabled = False
+        dotheranking()
+        Dim result As String = "The game is over !" & vbCrLf & plateau.rank1.Text & vbCrLf & plateau.rank2.Text
+        If plateau.rank3.Visible Then result = result & vbCrLf & plateau.rank3.Text
+        If plateau.rank4.Visible Then result = result & vbCrLf & plateau.rank4.Text
+        MsgBox(result)
+        plateau.Close()
+    End Sub
 End Module

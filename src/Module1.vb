@@ -6,10 +6,25 @@ Partial Module Module1
     Public stockdepart As Integer
     Public chancenb As Integer
     Public worstshare, playergivenworst1, playergivenworst2, playergivenworst3, bestshare As Integer
+    ''' <summary>
+    ''' Each positionjN list holds one picture box per square, indexed 0 to 11 by casejN. Only the
+    ''' box at the current square is visible.
+    ''' </summary>
     Public positionj1 As New ArrayList, positionj2 As New ArrayList, positionj3 As New ArrayList, positionj4 As New ArrayList
+    ''' <summary>
+    ''' assetsjN holds four counts by index: 0 jaune, 1 vert, 2 bleu, 3 rouge. The elements are
+    ''' Objects, so the "+ 1" in acheter relies on Option Strict Off late binding.
+    ''' </summary>
     Public assetsj1 As New ArrayList, assetsj2 As New ArrayList, assetsj3 As New ArrayList, assetsj4 As New ArrayList
     Public valuejaune As Single = 0, valuerouge As Single = 0, valuevert As Single = 0, valuebleu As Single = 0
+    ''' <summary>
+    ''' Square index from 0 to 11, used directly as an index into positionjN.
+    ''' </summary>
     Public casej1 As Integer = 0, casej2 As Integer = 0, casej3 As Integer = 0, casej4 As Integer = 0
+    ''' <summary>
+    ''' When endturn is True the move is finished, and the next click on the dice passes the turn
+    ''' instead of rolling.
+    ''' </summary>
     Public endturn As Boolean = False
     Public moneyj1 As Integer = 0, moneyj2 As Integer = 0, moneyj3 As Integer = 0, moneyj4 As Integer = 0
     Public capitaltotalj1 As Integer = 0, capitaltotalj2 As Integer = 0, capitaltotalj3 As Integer = 0, capitaltotalj4 As Integer = 0

@@ -1,0 +1,19 @@
+Public Class chance4
+
+    Private Sub chance4_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        readytoclose = False
+    End Sub
+
+    Private Sub chance4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If (readytoclose = False) Then
+            e.Cancel = True
+            MsgBox("You have to chose an answer")
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        sellworst()
+        deactivatetrick(1)
+    End Sub
+
+End Class
