@@ -207,9 +207,10 @@ Partial Module Module1
                             End If
                         Else
                             ' With no shares, echangeafficher is not called and sold keeps
-                            ' whatever value it had. Unlike the grant squares, deactivate is not
-                            ' called on this path.
+                            ' whatever value it had. As on the grant squares, deactivate(False)
+                            ' lets play go on.
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                     ' Same steps as player 1, using player 2's array and labels. The four player
@@ -251,6 +252,7 @@ Partial Module Module1
                             End If
                         Else
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                     Case 3
@@ -290,6 +292,7 @@ Partial Module Module1
                             End If
                         Else
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                     Case 4
@@ -329,6 +332,7 @@ Partial Module Module1
                             End If
                         Else
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                 End Select
@@ -405,6 +409,7 @@ Partial Module Module1
                             ' that are checked. The same no-shares path as square 1 follows: no
                             ' exchange opens and sold is left unchanged.
                             MsgBox("The next player does not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                     Case 2
@@ -444,6 +449,7 @@ Partial Module Module1
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
+                                deactivate(False)
                                 Exit Sub
                             End If
                         Else
@@ -479,6 +485,7 @@ Partial Module Module1
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
+                                deactivate(False)
                                 Exit Sub
                             End If
                         End If
@@ -518,6 +525,7 @@ Partial Module Module1
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
+                                deactivate(False)
                                 Exit Sub
                             End If
                         Else
@@ -553,6 +561,7 @@ Partial Module Module1
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
+                                deactivate(False)
                                 Exit Sub
                             End If
                         End If
@@ -589,6 +598,7 @@ Partial Module Module1
                             End If
                         Else
                             MsgBox("The next player does not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
                 End Select
@@ -841,8 +851,26 @@ Partial Module Module1
                 Echange.bleu.Text = (valuebleu - 1).ToString
                 Select Case tour
                     Case 1
-                        ' Here the colours are disabled before echangeafficher runs, the opposite
-                        ' order from squares 1 and 3.
+                        ' The cap is three shares here rather than two: a total of 3 or more gives
+                        ' 3, 2 gives 2, and 1 gives 1. For example, holdings 1, 0, 3, 0 give sold
+                        ' 3. echangeafficher enables all four colours, so the colours the player
+                        ' does not hold are disabled after it, as on squares 1 and 3.
+                        If assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) >= 3 Then
+                            echangeafficher(10)
+                            sold = 3
+                        ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 2 Then
+                            echangeafficher(10)
+                            sold = 2
+                        ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
+                            echangeafficher(10)
+                            sold = 1
+                        Else
+                            ' With no shares, only the message is shown, sold keeps its previous
+                            ' value and deactivate(False) lets play go on.
+                            MsgBox("You do not have any shares")
+                            deactivate(False)
+                            Exit Sub
+                        End If
                         If assetsj1(0) = 0 Then
                             Echange.jaune.Enabled = False
                         End If
@@ -855,25 +883,21 @@ Partial Module Module1
                         If assetsj1(3) = 0 Then
                             Echange.rouge.Enabled = False
                         End If
-                        ' The cap is three shares here rather than two: a total of 3 or more gives
-                        ' 3, 2 gives 2, and 1 gives 1. For example, holdings 1, 0, 3, 0 give sold
-                        ' 3.
-                        If assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) >= 3 Then
+                    Case 2
+                        If assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) >= 3 Then
                             echangeafficher(10)
                             sold = 3
-                        ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 2 Then
+                        ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 2 Then
                             echangeafficher(10)
                             sold = 2
-                        ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
+                        ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 1 Then
                             echangeafficher(10)
                             sold = 1
                         Else
-                            ' With no shares, only the message is shown. The fields have already
-                            ' been relabelled and disabled, and sold keeps its previous value.
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
-                    Case 2
                         If assetsj2(0) = 0 Then
                             Echange.jaune.Enabled = False
                         End If
@@ -886,20 +910,21 @@ Partial Module Module1
                         If assetsj2(3) = 0 Then
                             Echange.rouge.Enabled = False
                         End If
-                        If assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) >= 3 Then
+                    Case 3
+                        If assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) >= 3 Then
                             echangeafficher(10)
                             sold = 3
-                        ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 2 Then
+                        ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 2 Then
                             echangeafficher(10)
                             sold = 2
-                        ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 1 Then
+                        ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 1 Then
                             echangeafficher(10)
                             sold = 1
                         Else
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
                         End If
-                    Case 3
                         If assetsj3(0) = 0 Then
                             Echange.jaune.Enabled = False
                         End If
@@ -912,32 +937,7 @@ Partial Module Module1
                         If assetsj3(3) = 0 Then
                             Echange.rouge.Enabled = False
                         End If
-                        If assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) >= 3 Then
-                            echangeafficher(10)
-                            sold = 3
-                        ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 2 Then
-                            echangeafficher(10)
-                            sold = 2
-                        ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 1 Then
-                            echangeafficher(10)
-                            sold = 1
-                        Else
-                            MsgBox("You do not have any shares")
-                            Exit Sub
-                        End If
                     Case 4
-                        If assetsj4(0) = 0 Then
-                            Echange.jaune.Enabled = False
-                        End If
-                        If assetsj4(1) = 0 Then
-                            Echange.vert.Enabled = False
-                        End If
-                        If assetsj4(2) = 0 Then
-                            Echange.bleu.Enabled = False
-                        End If
-                        If assetsj4(3) = 0 Then
-                            Echange.rouge.Enabled = False
-                        End If
                         If assetsj4(0) + assetsj4(1) + assetsj4(2) + assetsj4(3) >= 3 Then
                             echangeafficher(10)
                             sold = 3
@@ -949,7 +949,20 @@ Partial Module Module1
                             sold = 1
                         Else
                             MsgBox("You do not have any shares")
+                            deactivate(False)
                             Exit Sub
+                        End If
+                        If assetsj4(0) = 0 Then
+                            Echange.jaune.Enabled = False
+                        End If
+                        If assetsj4(1) = 0 Then
+                            Echange.vert.Enabled = False
+                        End If
+                        If assetsj4(2) = 0 Then
+                            Echange.bleu.Enabled = False
+                        End If
+                        If assetsj4(3) = 0 Then
+                            Echange.rouge.Enabled = False
                         End If
                 End Select
 
