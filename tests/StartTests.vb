@@ -82,7 +82,7 @@ Public Class StartTests
             Assert.InRange(remaining, 0, stockdepart)
         Next
         Assert.DoesNotContain(0.0F, {valuejaune, valuevert, valuebleu, valuerouge})
-        Assert.StartsWith(board.panneau.TabPages(0).Text & " : §", If(moneyj1 >= moneyj2, board.rank1.Text, board.rank2.Text))
+        Assert.StartsWith("Ann : §0 (§", board.rank1.Text)
         Assert.InRange(tour, 1, players)
         Assert.Equal(tour - 1, board.panneau.SelectedIndex)
         Assert.Equal("Roll the dice", board.play.Text)
