@@ -109,11 +109,11 @@ Public Class BoardTests
         Dim board = Setup("3", 1, {1, 0, 0, 2}, {4, -4, -2, 2})
         moneyj1 = 10 : moneyj2 = 30 : moneyj3 = 20
         refreshassets()
-        Assert.Equal("Player 2 : §30 (§" & capitaltotalj2 & ")", board.rank1.Text)
-        Assert.Equal("Player 3 : §20 (§" & capitaltotalj3 & ")", board.rank2.Text)
+        Assert.Equal("Player 2 : §30 (§30)", board.rank1.Text)
+        Assert.Equal("Player 3 : §20 (§20)", board.rank2.Text)
         Assert.Equal("Player 1 : §10 (§18)", board.rank3.Text)
-        Assert.Equal((stockdepart - 1 - assetsj2(0) - assetsj3(0)).ToString, board.yellowleft.Text)
-        Assert.Equal((stockdepart - 2 - assetsj2(3) - assetsj3(3)).ToString, board.redleft.Text)
+        Assert.Equal((stockdepart - 1).ToString, board.yellowleft.Text)
+        Assert.Equal((stockdepart - 2).ToString, board.redleft.Text)
     End Sub
 
     <Fact>

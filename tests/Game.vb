@@ -39,13 +39,19 @@ Module Game
         Return Forms.plateau
     End Function
 
-    ''' <summary>Starts a game, then gives the current player the holdings and prices named, after a move.</summary>
+    ''' <summary>Starts a game, then gives the current player the holdings and prices named, after a move; the others hold nothing.</summary>
     Function Setup(ByVal players As String, ByVal player As Integer, ByVal holdings As Integer(), ByVal prices As Single()) As plateau
         Dim board = StartGame(players)
         tour = player
-        Dim assets = {assetsj1, assetsj2, assetsj3, assetsj4}(player - 1)
+        ' The other seats hold nothing, so the whole stock of each colour is there to take.
+        For Each assets In {assetsj1, assetsj2, assetsj3, assetsj4}
+            For i = 0 To 3
+                assets(i) = 0
+            Next
+        Next
+        Dim hand = {assetsj1, assetsj2, assetsj3, assetsj4}(player - 1)
         For i = 0 To 3
-            assets(i) = holdings(i)
+            hand(i) = holdings(i)
         Next
         valuejaune = prices(0) : valuevert = prices(1) : valuebleu = prices(2) : valuerouge = prices(3)
         tourj(player)
@@ -95,8 +101,4 @@ Module Game
             End If
         Next
     End Sub
-
-    Function Visible(ByVal form As Form) As Boolean
-        Return Not form.IsDisposed AndAlso form.Visible
-    End Function
 End Module

@@ -12,7 +12,7 @@ Public Class SquareTests
             Assert.Equal(1, assetsj1(colours(i)))
             Assert.True(board.play.Enabled)
         Next
-        Assert.Equal(stockdepart - 1 - assetsj2(2), stockbleu)
+        Assert.Equal(stockdepart - 1, stockbleu)
         assetsj2(2) = stockdepart - 1
         refreshassets()
         board.play.Enabled = False
@@ -25,7 +25,6 @@ Public Class SquareTests
     <Fact>
     Sub GiveSquareSendsTwoSharesToTheNextPlayer()
         Dim board = Setup("3", 3, {1, 0, 2, 0}, {1, -1, 1, -1})
-        Dim before = assetsj1.Cast(Of Integer)().Take(4).ToArray()
         casenumber(1)
         Dim window = Forms.echange
         Assert.True(window.Visible)
@@ -36,7 +35,7 @@ Public Class SquareTests
         window.bleu.PerformClick()
         Assert.True(window.IsDisposed)
         Assert.Equal({0, 0, 1, 0}, assetsj3.Cast(Of Integer)().Take(4))
-        Assert.Equal({before(0) + 1, before(1), before(2) + 1, before(3)}, assetsj1.Cast(Of Integer)().Take(4))
+        Assert.Equal({1, 0, 1, 0}, assetsj1.Cast(Of Integer)().Take(4))
         Assert.True(board.play.Enabled)
     End Sub
 
@@ -82,15 +81,12 @@ Public Class SquareTests
     <Fact>
     Sub WithoutSharesGiveAndSellSquaresSayItAndPlayGoesOn()
         Dim board = Setup("2", 1, {0, 0, 0, 0}, {1, -1, 1, -1})
-        For i = 0 To 3
-            assetsj2(i) = 0
-        Next
         For Each square In {1, 3, 10}
             board.play.Enabled = False
             Dim messages = Answer(Sub() casenumber(square))
             Assert.Equal({If(square = 3, "The next player does not have any shares", "You do not have any shares")}, messages)
             Assert.True(board.play.Enabled)
-            Assert.False(Visible(Forms.echange))
+            Assert.False(Forms.echange.Visible)
         Next
     End Sub
 
