@@ -351,9 +351,8 @@ Partial Module Module1
     ''' form still closes.
     ''' </summary>
     Public Sub invertcase(ByVal x As String)
-        ' The temporary is Integer, so the price taken out of x comes back rounded to a whole
-        ' number.
-        Dim a As Integer
+        ' The temporary is Single, like the prices, so a swapped price keeps its fractional part.
+        Dim a As Single
         With invert
             Select Case x
                 Case "jaune"
@@ -434,11 +433,11 @@ Partial Module Module1
     End Sub
     ''' <summary>
     ''' Doubles the price of colour x, or halves it when it is zero or below. The gain is then taken
-    ''' from the other three colours. For whole prices their total drops by exactly the gain.
+    ''' from the other three colours. Their total drops by exactly the gain.
     ''' </summary>
     Public Sub doublevalue(ByVal x As String)
-        ' Integer, so both the starting price and the gain are rounded to whole numbers.
-        Dim a As Integer
+        ' Single, like the prices, so the gain taken from the other colours is the exact gain.
+        Dim a As Single
         Select Case x
             Case "jaune"
                 a = valuejaune
