@@ -120,11 +120,12 @@ Public Class BoardTests
     Sub EqualCashKeepsSeatOrderAndLaterSeatsRiseOnlyWhenAhead()
         Dim board = StartGame("4")
         moneyj1 = 5 : moneyj2 = 5 : moneyj3 = 5 : moneyj4 = 5
+        Dim order = Function() {board.rank1, board.rank2, board.rank3, board.rank4}.Select(Function(r) r.Text.Substring(0, 8))
         dotheranking()
-        Assert.Equal({"Player 1", "Player 2", "Player 3", "Player 4"}, {board.rank1, board.rank2, board.rank3, board.rank4}.Select(Function(r) r.Text.Split(" "c)(0) & " " & r.Text.Split(" "c)(1)))
+        Assert.Equal({"Player 1", "Player 2", "Player 3", "Player 4"}, order())
         moneyj4 = 6 : moneyj2 = 4
         dotheranking()
-        Assert.Equal({"Player 4", "Player 1", "Player 3", "Player 2"}, {board.rank1, board.rank2, board.rank3, board.rank4}.Select(Function(r) r.Text.Split(" "c)(0) & " " & r.Text.Split(" "c)(1)))
+        Assert.Equal({"Player 4", "Player 1", "Player 3", "Player 2"}, order())
         nbjoueurs = 2
         dotheranking()
         Assert.False(board.rank3.Visible Or board.rank4.Visible)
