@@ -1,4 +1,0 @@
-Partial Class plateau
-    Inherits System.Windows.Forms.Form
-
-End Class
