@@ -26,7 +26,7 @@ Public Class invert
     ''' Yellow is the first pick, and the other left buttons are hidden to fix that choice. The
     ''' other colours repeat this pattern.
     ''' </summary>
-    Private Sub vendrejaunej1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jaune1.Click
+    Private Sub jaune1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jaune1.Click
         rouge1.Visible = False
         vert1.Visible = False
         bleu1.Visible = False

@@ -154,7 +154,7 @@ Partial Public Class plateau
 
     End Sub
 
-    Private Sub Label26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles inflationtext.Click
+    Private Sub inflationtext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles inflationtext.Click
 
     End Sub
 

@@ -4,11 +4,7 @@ Partial Public Class plateau
     Private Sub plateau_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to vendrebleuj1, so it sells blue from the j1 sell
-    ''' buttons.
-    ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vendrebleuj1.Click
+    Private Sub vendrebleuj1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vendrebleuj1.Click
         vendre("bleu")
     End Sub
 
