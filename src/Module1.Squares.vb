@@ -6,7 +6,7 @@ Partial Module Module1
     ''' Squares 1 and 10 open an exchange for the current player, square 3 opens one for the next
     ''' player, squares 5 and 11 open the invert form, and square 8 gives an extra roll. Colour
     ''' indexes are the same throughout: 0 yellow, 1 green, 2 blue, 3 red, matching the assetsjN
-    ''' arrays and the Echange controls.
+    ''' arrays and the echange controls.
     ''' </summary>
     Sub casenumber(ByVal numerodecaseenpartantdezero As Integer)
         Select Case numerodecaseenpartantdezero
@@ -166,10 +166,10 @@ Partial Module Module1
                     Case 1
                         ' On this square the fields show the player's current holdings, copied
                         ' from the board labels. Squares 3 and 10 show prices minus one instead.
-                        Echange.jaune.Text = plateau.yellowj1.Text
-                        Echange.rouge.Text = plateau.redj1.Text
-                        Echange.vert.Text = plateau.greenj1.Text
-                        Echange.bleu.Text = plateau.bluej1.Text
+                        echange.jaune.Text = plateau.yellowj1.Text
+                        echange.rouge.Text = plateau.redj1.Text
+                        echange.vert.Text = plateau.greenj1.Text
+                        echange.bleu.Text = plateau.bluej1.Text
                         ' sold caps the exchange at two shares: a total of 2 or more gives 2, and
                         ' exactly 1 gives 1. For example, holdings 1, 0, 3, 0 total 4, so sold is
                         ' 2 and the green and red fields are disabled. A colour held at zero is
@@ -179,31 +179,31 @@ Partial Module Module1
                             echangeafficher(1)
                             sold = 2
                             If assetsj1(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj1(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj1(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj1(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
                             echangeafficher(1)
                             sold = 1
                             If assetsj1(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj1(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj1(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj1(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             ' With no shares, echangeafficher is not called and sold keeps
@@ -216,39 +216,39 @@ Partial Module Module1
                     ' Same steps as player 1, using player 2's array and labels. The four player
                     ' blocks must stay in step when one is changed.
                     Case 2
-                        Echange.jaune.Text = plateau.yellowj2.Text
-                        Echange.rouge.Text = plateau.redj2.Text
-                        Echange.vert.Text = plateau.greenj2.Text
-                        Echange.bleu.Text = plateau.bluej2.Text
+                        echange.jaune.Text = plateau.yellowj2.Text
+                        echange.rouge.Text = plateau.redj2.Text
+                        echange.vert.Text = plateau.greenj2.Text
+                        echange.bleu.Text = plateau.bluej2.Text
                         If assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) >= 2 Then
                             echangeafficher(1)
                             sold = 2
                             If assetsj2(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj2(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj2(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj2(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 1 Then
                             echangeafficher(1)
                             sold = 1
                             If assetsj2(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj2(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj2(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj2(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             MsgBox("You do not have any shares")
@@ -256,39 +256,39 @@ Partial Module Module1
                             Exit Sub
                         End If
                     Case 3
-                        Echange.jaune.Text = plateau.yellowj3.Text
-                        Echange.rouge.Text = plateau.redj3.Text
-                        Echange.vert.Text = plateau.greenj3.Text
-                        Echange.bleu.Text = plateau.bluej3.Text
+                        echange.jaune.Text = plateau.yellowj3.Text
+                        echange.rouge.Text = plateau.redj3.Text
+                        echange.vert.Text = plateau.greenj3.Text
+                        echange.bleu.Text = plateau.bluej3.Text
                         If assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) >= 2 Then
                             echangeafficher(1)
                             sold = 2
                             If assetsj3(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj3(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj3(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj3(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 1 Then
                             echangeafficher(1)
                             sold = 1
                             If assetsj3(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj3(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj3(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj3(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             MsgBox("You do not have any shares")
@@ -296,39 +296,39 @@ Partial Module Module1
                             Exit Sub
                         End If
                     Case 4
-                        Echange.jaune.Text = plateau.yellowj4.Text
-                        Echange.rouge.Text = plateau.redj4.Text
-                        Echange.vert.Text = plateau.greenj4.Text
-                        Echange.bleu.Text = plateau.bluej4.Text
+                        echange.jaune.Text = plateau.yellowj4.Text
+                        echange.rouge.Text = plateau.redj4.Text
+                        echange.vert.Text = plateau.greenj4.Text
+                        echange.bleu.Text = plateau.bluej4.Text
                         If assetsj4(0) + assetsj4(1) + assetsj4(2) + assetsj4(3) >= 2 Then
                             echangeafficher(1)
                             sold = 2
                             If assetsj4(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj4(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj4(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj4(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj4(0) + assetsj4(1) + assetsj4(2) + assetsj4(3) = 1 Then
                             echangeafficher(1)
                             sold = 1
                             If assetsj4(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj4(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj4(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj4(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             MsgBox("You do not have any shares")
@@ -365,10 +365,10 @@ Partial Module Module1
                 ' Sale prices are shown one below the current value, so valuejaune 5 is shown as
                 ' 4. These fields are set before the holdings check, so their text changes even
                 ' when no exchange opens.
-                Echange.jaune.Text = (valuejaune - 1).ToString
-                Echange.rouge.Text = (valuerouge - 1).ToString
-                Echange.vert.Text = (valuevert - 1).ToString
-                Echange.bleu.Text = (valuebleu - 1).ToString
+                echange.jaune.Text = (valuejaune - 1).ToString
+                echange.rouge.Text = (valuerouge - 1).ToString
+                echange.vert.Text = (valuevert - 1).ToString
+                echange.bleu.Text = (valuebleu - 1).ToString
                 ' The exchange here uses the next player's holdings. Player 1 is always followed
                 ' by player 2, since there are at least two players. Player 4 always wraps back to
                 ' player 1. The cap is two shares, the same as square 1.
@@ -378,31 +378,31 @@ Partial Module Module1
                             echangeafficher(3)
                             sold = 2
                             If assetsj2(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj2(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj2(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj2(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) = 1 Then
                             echangeafficher(3)
                             sold = 1
                             If assetsj2(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj2(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj2(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj2(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             ' The message refers to the next player because it is their shares
@@ -420,32 +420,32 @@ Partial Module Module1
                                 echangeafficher(3)
                                 sold = 2
                                 If assetsj3(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj3(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj3(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj3(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
 
                             ElseIf assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) = 1 Then
                                 echangeafficher(3)
                                 sold = 1
                                 If assetsj3(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj3(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj3(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj3(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
@@ -457,31 +457,31 @@ Partial Module Module1
                                 echangeafficher(3)
                                 sold = 2
                                 If assetsj1(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj1(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj1(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj1(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
                                 echangeafficher(3)
                                 sold = 1
                                 If assetsj1(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj1(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj1(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj1(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
@@ -497,31 +497,31 @@ Partial Module Module1
                                 echangeafficher(3)
                                 sold = 2
                                 If assetsj4(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj4(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj4(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj4(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             ElseIf assetsj4(0) + assetsj4(1) + assetsj4(2) + assetsj4(3) = 1 Then
                                 echangeafficher(3)
                                 sold = 1
                                 If assetsj4(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj4(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj4(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj4(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
@@ -533,31 +533,31 @@ Partial Module Module1
                                 echangeafficher(3)
                                 sold = 2
                                 If assetsj1(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj1(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj1(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj1(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
                                 echangeafficher(3)
                                 sold = 1
                                 If assetsj1(0) = 0 Then
-                                    Echange.jaune.Enabled = False
+                                    echange.jaune.Enabled = False
                                 End If
                                 If assetsj1(1) = 0 Then
-                                    Echange.vert.Enabled = False
+                                    echange.vert.Enabled = False
                                 End If
                                 If assetsj1(2) = 0 Then
-                                    Echange.bleu.Enabled = False
+                                    echange.bleu.Enabled = False
                                 End If
                                 If assetsj1(3) = 0 Then
-                                    Echange.rouge.Enabled = False
+                                    echange.rouge.Enabled = False
                                 End If
                             Else
                                 MsgBox("The next player does not have any shares")
@@ -570,31 +570,31 @@ Partial Module Module1
                             echangeafficher(3)
                             sold = 2
                             If assetsj1(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj1(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj1(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj1(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         ElseIf assetsj1(0) + assetsj1(1) + assetsj1(2) + assetsj1(3) = 1 Then
                             echangeafficher(3)
                             sold = 1
                             If assetsj1(0) = 0 Then
-                                Echange.jaune.Enabled = False
+                                echange.jaune.Enabled = False
                             End If
                             If assetsj1(1) = 0 Then
-                                Echange.vert.Enabled = False
+                                echange.vert.Enabled = False
                             End If
                             If assetsj1(2) = 0 Then
-                                Echange.bleu.Enabled = False
+                                echange.bleu.Enabled = False
                             End If
                             If assetsj1(3) = 0 Then
-                                Echange.rouge.Enabled = False
+                                echange.rouge.Enabled = False
                             End If
                         Else
                             MsgBox("The next player does not have any shares")
@@ -845,10 +845,10 @@ Partial Module Module1
                 caseactuelle = 10
                 ' Prices are shown one below value, as on square 3, but here it is the current
                 ' player's holdings that are checked.
-                Echange.jaune.Text = (valuejaune - 1).ToString
-                Echange.rouge.Text = (valuerouge - 1).ToString
-                Echange.vert.Text = (valuevert - 1).ToString
-                Echange.bleu.Text = (valuebleu - 1).ToString
+                echange.jaune.Text = (valuejaune - 1).ToString
+                echange.rouge.Text = (valuerouge - 1).ToString
+                echange.vert.Text = (valuevert - 1).ToString
+                echange.bleu.Text = (valuebleu - 1).ToString
                 Select Case tour
                     Case 1
                         ' The cap is three shares here rather than two: a total of 3 or more gives
@@ -872,16 +872,16 @@ Partial Module Module1
                             Exit Sub
                         End If
                         If assetsj1(0) = 0 Then
-                            Echange.jaune.Enabled = False
+                            echange.jaune.Enabled = False
                         End If
                         If assetsj1(1) = 0 Then
-                            Echange.vert.Enabled = False
+                            echange.vert.Enabled = False
                         End If
                         If assetsj1(2) = 0 Then
-                            Echange.bleu.Enabled = False
+                            echange.bleu.Enabled = False
                         End If
                         If assetsj1(3) = 0 Then
-                            Echange.rouge.Enabled = False
+                            echange.rouge.Enabled = False
                         End If
                     Case 2
                         If assetsj2(0) + assetsj2(1) + assetsj2(2) + assetsj2(3) >= 3 Then
@@ -899,16 +899,16 @@ Partial Module Module1
                             Exit Sub
                         End If
                         If assetsj2(0) = 0 Then
-                            Echange.jaune.Enabled = False
+                            echange.jaune.Enabled = False
                         End If
                         If assetsj2(1) = 0 Then
-                            Echange.vert.Enabled = False
+                            echange.vert.Enabled = False
                         End If
                         If assetsj2(2) = 0 Then
-                            Echange.bleu.Enabled = False
+                            echange.bleu.Enabled = False
                         End If
                         If assetsj2(3) = 0 Then
-                            Echange.rouge.Enabled = False
+                            echange.rouge.Enabled = False
                         End If
                     Case 3
                         If assetsj3(0) + assetsj3(1) + assetsj3(2) + assetsj3(3) >= 3 Then
@@ -926,16 +926,16 @@ Partial Module Module1
                             Exit Sub
                         End If
                         If assetsj3(0) = 0 Then
-                            Echange.jaune.Enabled = False
+                            echange.jaune.Enabled = False
                         End If
                         If assetsj3(1) = 0 Then
-                            Echange.vert.Enabled = False
+                            echange.vert.Enabled = False
                         End If
                         If assetsj3(2) = 0 Then
-                            Echange.bleu.Enabled = False
+                            echange.bleu.Enabled = False
                         End If
                         If assetsj3(3) = 0 Then
-                            Echange.rouge.Enabled = False
+                            echange.rouge.Enabled = False
                         End If
                     Case 4
                         If assetsj4(0) + assetsj4(1) + assetsj4(2) + assetsj4(3) >= 3 Then
@@ -953,16 +953,16 @@ Partial Module Module1
                             Exit Sub
                         End If
                         If assetsj4(0) = 0 Then
-                            Echange.jaune.Enabled = False
+                            echange.jaune.Enabled = False
                         End If
                         If assetsj4(1) = 0 Then
-                            Echange.vert.Enabled = False
+                            echange.vert.Enabled = False
                         End If
                         If assetsj4(2) = 0 Then
-                            Echange.bleu.Enabled = False
+                            echange.bleu.Enabled = False
                         End If
                         If assetsj4(3) = 0 Then
-                            Echange.rouge.Enabled = False
+                            echange.rouge.Enabled = False
                         End If
                 End Select
 
