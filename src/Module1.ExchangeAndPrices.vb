@@ -1,7 +1,5 @@
 Partial Module Module1
 
-    'DECLARATIONS
-
     ''' <summary>
     ''' Handles one blue move; index 2 of each assets list is the blue count. With x = 1 the current
     ''' player (tour) passes one blue to the next player. With x = 3 the next player sells one blue

@@ -91,7 +91,6 @@ Partial Module Module1
     ''' leaves play unchanged. Other players' buttons are not touched.
     ''' </summary>
     Public Sub deactivate(ByVal x As Boolean)
-        Dim bool As Boolean = True
         With plateau
             If x = False Then
                 plateau.play.Enabled = True
@@ -133,7 +132,7 @@ Partial Module Module1
                         .vendrevertj4.Enabled = True
                         .vendrerougej4.Enabled = True
                 End Select
-            ElseIf x = bool Then
+            ElseIf x = True Then
                 Select Case tour
                     Case 1
                         .vendrejaunej1.Enabled = False
@@ -433,10 +432,10 @@ Partial Module Module1
         assetsj4.Add(a) : assetsj4.Add(c) : assetsj4.Add(reste) : assetsj4.Add(b)
         ' Player 1's counts start above stockdepart so the loop condition holds and the deal runs
         ' at least once.
-        assetsj1.Item(0) = CInt(stockdepart + 1)
-        assetsj1.Item(1) = CInt(stockdepart + 1)
-        assetsj1.Item(2) = CInt(stockdepart + 1)
-        assetsj1.Item(3) = CInt(stockdepart + 1)
+        assetsj1.Item(0) = stockdepart + 1
+        assetsj1.Item(1) = stockdepart + 1
+        assetsj1.Item(2) = stockdepart + 1
+        assetsj1.Item(3) = stockdepart + 1
         ' Redeals every player until no colour's total exceeds stockdepart. Each hand always holds
         ' 6 shares, so the loop can only end if 4 * stockdepart >= 6 * x. Four players need
         ' stockdepart of at least 6, and at exactly 6 every colour must total 6, which can take
