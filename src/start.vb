@@ -19,8 +19,8 @@ Public Class start
                 ' Rnd() is in [0, 1), so this picks a first player from 1 to 2. The 3 and 4 player
                 ' cases follow the same pattern.
                 tour = Int(Rnd() * 2 + 1)
-                ' Start money grows with the player count: 5, 10 and then 15.
-                stockdepart = 5 ' start money
+                ' The share stock of each colour grows with the player count: 5, 10 and then 15.
+                stockdepart = 5 ' shares of each colour
                 repartitionactifs(2)
                 With plateau
                     ' Page 3 must go before page 2, because removing 2 first shifts the fourth
