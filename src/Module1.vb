@@ -43,15 +43,15 @@ Partial Module Module1
         While valuejaune = 0 Or valuerouge = 0 Or valuebleu = 0 Or valuevert = 0 Or newturn
             newturn = False
             ' 0 to 3; it only picks which sign each pair receives.
-            Dim fluctuationtype As Integer = CInt(Int(Rnd() * 4))
+            Dim fluctuationtype As Integer = Int(Rnd() * 4)
             Dim fluctuation As Integer, fluctuation2 As Integer
             ' 85% of steps move by -2 to 2 (Int(Rnd() * 5) is 0 to 4), the rest by -3 to 3.
             If Rnd() < 0.85 Then
-                fluctuation = CInt(Int(Rnd() * 5) - 2)
-                fluctuation2 = CInt(Int(Rnd() * 5) - 2)
+                fluctuation = Int(Rnd() * 5) - 2
+                fluctuation2 = Int(Rnd() * 5) - 2
             Else
-                fluctuation = CInt(Int(Rnd() * 7) - 3)
-                fluctuation2 = CInt(Int(Rnd() * 7) - 3)
+                fluctuation = Int(Rnd() * 7) - 3
+                fluctuation2 = Int(Rnd() * 7) - 3
             End If
             ' Each step moves yellow and green by opposite amounts, and red and blue likewise, so
             ' jaune + vert and rouge + bleu never change here. From the declared start of 0, each
@@ -191,13 +191,13 @@ Partial Module Module1
                 ' Cash loses a tenth of its absolute value, floored: 250 becomes 225, 9 stays 9
                 ' since Int(0.9) is 0, and -50 becomes -55, so debt grows. Only the player whose
                 ' turn it is is charged.
-                moneyj1 = CInt(moneyj1 - Int(Math.Abs(moneyj1) * inflationvalue))
+                moneyj1 = moneyj1 - Int(Math.Abs(moneyj1) * inflationvalue)
             Case 2
-                moneyj2 = CInt(moneyj2 - Int(Math.Abs(moneyj2) * inflationvalue))
+                moneyj2 = moneyj2 - Int(Math.Abs(moneyj2) * inflationvalue)
             Case 3
-                moneyj3 = CInt(moneyj3 - Int(Math.Abs(moneyj3) * inflationvalue))
+                moneyj3 = moneyj3 - Int(Math.Abs(moneyj3) * inflationvalue)
             Case 4
-                moneyj4 = CInt(moneyj4 - Int(Math.Abs(moneyj4) * inflationvalue))
+                moneyj4 = moneyj4 - Int(Math.Abs(moneyj4) * inflationvalue)
         End Select
         refreshassets()
     End Sub
@@ -442,12 +442,12 @@ Partial Module Module1
         ' many redeals.
         Do While stockdepart < assetsj1.Item(3) + assetsj2.Item(3) + assetsj3.Item(3) + assetsj4.Item(3) Or stockdepart < assetsj1.Item(2) + assetsj2.Item(2) + assetsj3.Item(2) + assetsj4.Item(2) Or stockdepart < assetsj1.Item(1) + assetsj2.Item(1) + assetsj3.Item(1) + assetsj4.Item(1) Or stockdepart < assetsj1.Item(0) + assetsj2.Item(0) + assetsj3.Item(0) + assetsj4.Item(0)
             For d = 1 To x
-                actifs = CInt(Int(Rnd() * 7))
+                actifs = Int(Rnd() * 7)
                 ' b runs from 0 to actifs - 1 (0 when actifs is 0), so a = actifs - b is at least
                 ' 1 whenever actifs is above 0.
-                b = CInt(Int(Rnd() * actifs))
+                b = Int(Rnd() * actifs)
                 a = actifs - b
-                reste = CInt(Int(Rnd() * (7 - actifs)))
+                reste = Int(Rnd() * (7 - actifs))
                 ' c = 6 - actifs - reste is never negative because reste is at most 6 - actifs, so
                 ' every hand totals exactly 6. Example: actifs 4, b 1, a 3, reste 2 gives c 0,
                 ' i.e. 3 yellow, 0 green, 2 blue, 1 red.
