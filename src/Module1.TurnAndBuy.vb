@@ -8,6 +8,9 @@ Option Explicit On
 Partial Module Module1
 
     'assets
+    ''' <summary>
+    ''' tour selects the seat from 1 to 4; any other value makes the per-player routines do nothing.
+    ''' </summary>
     Public tour As Integer    ' Current player
     ''' <summary>
     ''' tour runs from 1 to nbjoueurs; clickdice wraps it back to 1 after the last player.

@@ -1,7 +1,4 @@
 Partial Module Module1
-    ''' <summary>
-    ''' tour selects the seat from 1 to 4; any other value makes the per-player routines do nothing.
-    ''' </summary>
     Public caseactuelle As Integer
     Public stockdepart As Integer
     Public chancenb As Integer
